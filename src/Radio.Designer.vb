@@ -1,0 +1,59 @@
+Partial Class Radio
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Slider1 As DevComponents.DotNetBar.Controls.Slider
+    Friend WithEvents TextBoxX1 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Highlighter1 As DevComponents.DotNetBar.Validator.Highlighter
+    Friend WithEvents BubbleBarTab1 As DevComponents.DotNetBar.BubbleBarTab
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetToOriginalSizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheclForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeDefaultStationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoveToTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MuteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnmuteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeStationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RockyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SkyFMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CountryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JazzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClassicalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AssortedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RockRadio1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ROCKYFMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMPEDFMCLASSICROCKToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AANCLASSICROCKToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class
