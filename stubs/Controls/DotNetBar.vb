@@ -75,7 +75,7 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A button whose Tooltip text shows as its tooltip.</summary>
     Public Class ButtonX
         Inherits Button
-        Private ReadOnly tip As New ToolTip()
+        Private ReadOnly tip As New ToolTip() With {.ShowAlways = True}
         Private tipText As String = ""
 
         Public Property ColorTable As eButtonColor
