@@ -48,9 +48,6 @@ Public MustInherit Class ProgramTest
     <TearDown>
     Public Sub CloseWindows()
         UpdateServerSetup.ServeVersion(UpdateServerSetup.ProgramVersion)
-        For Each window As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-            window.Close()
-        Next
         MyProject.Forms.mini = Nothing
         MyProject.Forms.about = Nothing
         MyProject.Forms.Form1 = Nothing

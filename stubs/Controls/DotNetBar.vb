@@ -76,17 +76,15 @@ Namespace DevComponents.DotNetBar
     Public Class ButtonX
         Inherits Button
         Private ReadOnly tip As New ToolTip() With {.ShowAlways = True}
-        Private tipText As String = ""
 
         Public Property ColorTable As eButtonColor
         Public Property Style As eDotNetBarStyle
 
         Public Property Tooltip As String
             Get
-                Return tipText
+                Return tip.GetToolTip(Me)
             End Get
             Set(value As String)
-                tipText = value
                 tip.SetToolTip(Me, value)
             End Set
         End Property
@@ -136,13 +134,9 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property Style As eDotNetBarStyle
 
         Protected Overrides Sub OnClick(e As EventArgs)
-            If CheckBoxStyle = eCheckBoxStyle.RadioButton AndAlso Checked Then
-                AutoCheck = False
-                MyBase.OnClick(e)
-                AutoCheck = True
-            Else
-                MyBase.OnClick(e)
-            End If
+            AutoCheck = Not (CheckBoxStyle = eCheckBoxStyle.RadioButton AndAlso Checked)
+            MyBase.OnClick(e)
+            AutoCheck = True
         End Sub
 
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)
