@@ -17,12 +17,14 @@ Partial Public Class Radio
                 ' Passing -1 for both sizes asks Windows to trim this process's working set as far
                 ' as it can. Pages are moved out of physical memory, not freed, so later access
                 ' can fault them back in.
-                SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess().Handle, -1, -1)
-                ' Every process with exactly this name is trimmed the same way. If none matches,
-                ' the loop does nothing.
-                For Each proc As System.Diagnostics.Process In System.Diagnostics.Process.GetProcessesByName("ApplicationName")
-                    SetProcessWorkingSetSize(proc.Handle, -1, -1)
-                Next
+                Using current As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess()
+                    SetProcessWorkingSetSize(current.Handle, -1, -1)
+                    ' Every process with this program's name is trimmed the same way.
+                    For Each proc As System.Diagnostics.Process In System.Diagnostics.Process.GetProcessesByName(current.ProcessName)
+                        SetProcessWorkingSetSize(proc.Handle, -1, -1)
+                        proc.Dispose()
+                    Next
+                End Using
             End If
         Catch ex As Exception
             ' Any exception quietly ends the method, so processes not yet reached in the loop are

@@ -11,11 +11,11 @@ Partial Public Class Radio
         ' below runs outside this Try.
         Try
             ' The update check runs on its own thread so the blocking web request does not freeze
-            ' the form while it loads. It starts before the saved station is applied, so its
-            ' prompt can appear while loading is still under way.
+            ' the form while it loads. It starts before the saved station is applied; its prompt
+            ' waits for the window's thread, so it appears once loading is done.
             T = New Thread(AddressOf AutoUpdate2)
-            ' Lets AutoUpdate and AutoUpdate2 set Label1 from the worker thread without the
-            ' cross-thread InvalidOperationException that Windows Forms raises in debug builds.
+            ' Turns off Windows Forms' cross-thread check; AutoUpdate and AutoUpdate2 still hand
+            ' their use of Label1 and their message boxes to the window's thread with Invoke.
             Control.CheckForIllegalCrossThreadCalls = False
             T.Start()
             FlushMemory()
@@ -430,36 +430,44 @@ Partial Public Class Radio
         FlushMemory()
     End Sub
     Private Sub AutoUpdate()
-        ' Any failure in the request or the prompt is swallowed. In that case Label1 keeps
-        ' whatever text and visibility it had at the moment of failure.
+        ' A failure in the request or the prompt hides Label1 and is shown in a message box. The
+        ' label and the message boxes are used on the window's own thread, through Invoke.
         Try
-            Label1.Text = "Checking for updates..."
-            Label1.Visible = True
+            Invoke(Sub()
+                       Label1.Text = "Checking for updates..."
+                       Label1.Visible = True
+                   End Sub)
             Dim request As HttpWebRequest = WebRequest.Create("http://player-updates.example/radiover.txt")
             Dim response As HttpWebResponse = request.GetResponse
             Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
             Dim Onto As String = reader.ReadToEnd()
+            response.Close()
             Dim T As String = Application.ProductVersion
-            If Onto.Contains(T) Then
-                Label1.Text = "No updates."
-                MessageBox.Show("You have the latest version.")
-                Label1.Visible = False
-            Else
-                Label1.Text = "Updates are avalible."
-                Dim dr As DialogResult = MessageBox.Show("There is an update avalible. These updates are typically updated radio stations and bug fixes. Do you want to download?", Me.Text, _
-                MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                Select Case dr
-                    Case Windows.Forms.DialogResult.Yes
-                        System.Diagnostics.Process.Start("http://player-site.example/media-radio-player.html")
-                        Label1.Visible = False
-                    Case Windows.Forms.DialogResult.No
-                        MsgBox("Another time then.", MsgBoxStyle.Critical)
-                        Label1.Visible = False
-                End Select
+            Invoke(Sub()
+                       If Onto.Trim() = T Then
+                           Label1.Text = "No updates."
+                           MessageBox.Show("You have the latest version.")
+                           Label1.Visible = False
+                       Else
+                           Label1.Text = "Updates are avalible."
+                           Dim dr As DialogResult = MessageBox.Show("There is an update avalible. These updates are typically updated radio stations and bug fixes. Do you want to download?", Me.Text, _
+                           MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                           Select Case dr
+                               Case Windows.Forms.DialogResult.Yes
+                                   System.Diagnostics.Process.Start("http://player-site.example/media-radio-player.html")
+                                   Label1.Visible = False
+                               Case Windows.Forms.DialogResult.No
+                                   MsgBox("Another time then.", MsgBoxStyle.Critical)
+                                   Label1.Visible = False
+                           End Select
 
-            End If
+                       End If
+                   End Sub)
         Catch ex As Exception
-
+            If Not IsDisposed Then Invoke(Sub()
+                                              Label1.Visible = False
+                                              MessageBox.Show(ex.GetBaseException().Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                          End Sub)
         End Try
     End Sub
     Private Sub AutoUpdate2()
@@ -470,21 +478,25 @@ Partial Public Class Radio
             Dim response As HttpWebResponse = request.GetResponse
             Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
             Dim Onto As String = reader.ReadToEnd()
+            response.Close()
             Dim T As String = Application.ProductVersion
             ' At launch the check stays silent when the version matches and prompts only when it
             ' does not. The menu-driven AutoUpdate reports both outcomes.
-            If Onto.Contains(T) Then
+            If Onto.Trim() = T Then
             Else
-                Dim dr As DialogResult = MessageBox.Show("There is an update avalible. These updates are typically updated radio stations and bug fixes. Do you want to download?", Me.Text, _
-                MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                Select Case dr
-                    Case Windows.Forms.DialogResult.Yes
-                        System.Diagnostics.Process.Start("http://player-site.example/media-radio-player.html")
-                        Label1.Visible = False
-                    Case Windows.Forms.DialogResult.No
-                        MsgBox("Another time then.", MsgBoxStyle.Critical)
-                        Label1.Visible = False
-                End Select
+                ' BeginInvoke, as Mono's Invoke runs the call on this thread while Radio is still loading.
+                EndInvoke(BeginInvoke(Sub()
+                                          Dim dr As DialogResult = MessageBox.Show("There is an update avalible. These updates are typically updated radio stations and bug fixes. Do you want to download?", Me.Text, _
+                                          MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                                          Select Case dr
+                                              Case Windows.Forms.DialogResult.Yes
+                                                  System.Diagnostics.Process.Start("http://player-site.example/media-radio-player.html")
+                                                  Label1.Visible = False
+                                              Case Windows.Forms.DialogResult.No
+                                                  MsgBox("Another time then.", MsgBoxStyle.Critical)
+                                                  Label1.Visible = False
+                                          End Select
+                                      End Sub))
             End If
         Catch ex As Exception
 

@@ -23,11 +23,14 @@ Public Class mini
             If Environment.OSVersion.Platform = PlatformID.Win32NT Then
                 ' Passing -1 for both sizes asks Windows to trim this process's working set; pages
                 ' are paged back in on demand.
-                SetProcessWorkingSetSize(Process.GetCurrentProcess().Handle, _
-                        -1, -1)
-                For Each p As Process In Process.GetProcessesByName("ApplicationName")
-                    SetProcessWorkingSetSize(p.Handle, -1, -1)
-                Next
+                Using current As Process = Process.GetCurrentProcess()
+                    SetProcessWorkingSetSize(current.Handle, _
+                            -1, -1)
+                    For Each p As Process In Process.GetProcessesByName(current.ProcessName)
+                        SetProcessWorkingSetSize(p.Handle, -1, -1)
+                        p.Dispose()
+                    Next
+                End Using
             End If
 
         Catch ex As Exception
@@ -49,24 +52,33 @@ Public Class mini
 
     'function used by the menu to update the program by downloading the listed version and checking it with the application version
     Private Sub AutoUpdate()
-        Dim request As HttpWebRequest = HttpWebRequest.Create("http://update.example/radiover.txt")
-        Dim response As HttpWebResponse = request.GetResponse()
-        Dim sr As StreamReader = New System.IO.StreamReader(response.GetResponseStream())
-        Dim newestversion As String
-        newestversion = sr.ReadToEnd()
-        Dim currentversion As String
-        currentversion = Application.ProductVersion
-        If newestversion.Contains(currentversion) Then
-            MessageBox.Show("You have the latest version.")
-        Else
-            Dim Answer As DialogResult = MessageBox.Show("There is an update avalible. These updates are typically updated radio stations and bug fixes. Do you want to download?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            Select Case Answer
-                Case Windows.Forms.DialogResult.Yes
-                    Process.Start("http://downloads.example/media-radio-player.html")
-                Case Windows.Forms.DialogResult.No
-                    MsgBox("Another time then.", MsgBoxStyle.Critical)
-            End Select
-        End If
+        ' A failure in the request or the prompt is shown in a message box. The message boxes are
+        ' shown on the window's own thread, through Invoke.
+        Try
+            Dim request As HttpWebRequest = HttpWebRequest.Create("http://update.example/radiover.txt")
+            Dim response As HttpWebResponse = request.GetResponse()
+            Dim sr As StreamReader = New System.IO.StreamReader(response.GetResponseStream())
+            Dim newestversion As String
+            newestversion = sr.ReadToEnd()
+            response.Close()
+            Dim currentversion As String
+            currentversion = Application.ProductVersion
+            Invoke(Sub()
+                       If newestversion.Trim() = currentversion Then
+                           MessageBox.Show("You have the latest version.")
+                       Else
+                           Dim Answer As DialogResult = MessageBox.Show("There is an update avalible. These updates are typically updated radio stations and bug fixes. Do you want to download?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                           Select Case Answer
+                               Case Windows.Forms.DialogResult.Yes
+                                   Process.Start("http://downloads.example/media-radio-player.html")
+                               Case Windows.Forms.DialogResult.No
+                                   MsgBox("Another time then.", MsgBoxStyle.Critical)
+                           End Select
+                       End If
+                   End Sub)
+        Catch ex As Exception
+            If Not IsDisposed Then Invoke(Sub() MessageBox.Show(ex.GetBaseException().Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error))
+        End Try
     End Sub
 
     Private Sub mini_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -235,7 +247,7 @@ Public Class mini
 
     Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
         ' AutoUpdate runs on a separate thread so the web request doesn't freeze the form while it
-        ' waits. Its message boxes are shown from that thread.
+        ' waits. Its message boxes are handed back to the form's thread.
         Dim update As New Threading.Thread(AddressOf AutoUpdate)
         Form.CheckForIllegalCrossThreadCalls = False
         update.Start()

@@ -1,3 +1,4 @@
+Imports System.Net
 Imports Radio_App.My
 
 ''' <summary>One test for each job in the program's list, through its own windows, menus and buttons.</summary>
@@ -162,7 +163,19 @@ Public Class JobTests
     Public Sub CheckForUpdatesReportsTheLatestVersion()
         Radio.Show()
         Radio.CheclForUpdatesToolStripMenuItem.PerformClick()
-        Assert.That(Answer("OK"), [Is].EqualTo("You have the latest version."))
+        Assert.That(Answer("OK"), [Is].EqualTo({"You have the latest version."}))
+
+        ' With the update server out of reach, mini's check says so and the program goes on.
+        Dim proxy As IWebProxy = WebRequest.DefaultWebProxy
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & UpdateServerSetup.FreePort())
+        Try
+            Mini.Show()
+            Mini.CheckForUpdatesToolStripMenuItem.PerformClick()
+            Assert.That(Answer("OK"), Has.Length.EqualTo(1))
+        Finally
+            WebRequest.DefaultWebProxy = proxy
+        End Try
+        Assert.That(Mini.Visible, [Is].True)
     End Sub
 
     <Test>

@@ -64,17 +64,15 @@ Public Class RuleTests
     Public Sub UpdateChecksReportOrOfferAsTheServedVersionAsks()
         Mini.Show()
         Mini.CheckForUpdatesToolStripMenuItem.PerformClick()
-        Assert.That(Answer("OK"), [Is].EqualTo("You have the latest version."))
+        Assert.That(Answer("OK"), [Is].EqualTo({"You have the latest version."}))
 
         UpdateServerSetup.ServeVersion("99.0.0.0")
         Dim offer As String = "There is an update avalible. These updates are typically updated radio stations and bug fixes. Do you want to download?"
         Radio.Show()
-        Assert.That(Answer("No"), [Is].EqualTo(offer), "the launch check")
-        Assert.That(Answer("OK"), [Is].EqualTo("Another time then."))
+        Assert.That(Answer("No", "OK"), [Is].EqualTo({offer, "Another time then."}), "the launch check")
         For Each item In {Radio.CheckForUpdatesToolStripMenuItem, Mini.CheckForUpdatesToolStripMenuItem}
             item.PerformClick()
-            Assert.That(Answer("No"), [Is].EqualTo(offer), item.Name)
-            Assert.That(Answer("OK"), [Is].EqualTo("Another time then."))
+            Assert.That(Answer("No", "OK"), [Is].EqualTo({offer, "Another time then."}), item.Name)
         Next
     End Sub
 End Class

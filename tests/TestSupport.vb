@@ -17,15 +17,20 @@ Public Class UpdateServerSetup
 
     <OneTimeSetUp>
     Public Sub StartServer()
-        Dim probe As New TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
-        probe.Stop()
+        Dim port As Integer = FreePort()
         ServeVersion(ProgramVersion)
         Dim server As New Thread(Sub() UpdateServer.Main(New String() {port.ToString(), VersionFile})) With {.IsBackground = True}
         server.Start()
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
     End Sub
+
+    ''' <summary>A port on 127.0.0.1 that nothing listens on.</summary>
+    Public Shared Function FreePort() As Integer
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+    End Function
 
     ''' <summary>The version that Application.ProductVersion gives when the program runs as itself.</summary>
     Public Shared ReadOnly ProgramVersion As String = GetType(Radio_App.Radio).Assembly.GetCustomAttribute(Of AssemblyInformationalVersionAttribute)().InformationalVersion
@@ -103,22 +108,37 @@ Public MustInherit Class ProgramTest
         Return System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
     End Function
 
-    ''' <summary>Waits for a message box, answers it with the button named, and returns its message.</summary>
-    Protected Shared Function Answer(ByVal button As String) As String
+    ''' <summary>
+    ''' Answers the message boxes that come next, in turn, with the buttons named, and returns their
+    ''' messages. A timer on this thread answers them, so it also reaches a box that is shown modally
+    ''' on this thread; each box must be shown on the window's thread, not on a worker thread.
+    ''' </summary>
+    Protected Shared Function Answer(ByVal ParamArray buttons As String()) As String()
+        Dim texts As New List(Of String)
+        Dim answered As New List(Of Form)
+        Dim problems As New List(Of String)
+        Dim clicker As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler clicker.Tick, Sub()
+                                     Dim box As Form = MessageBoxes().FirstOrDefault(Function(f) Not answered.Contains(f))
+                                     If box Is Nothing OrElse texts.Count = buttons.Length Then Return
+                                     Dim choices As List(Of Button) = box.Controls.OfType(Of Button)().ToList()
+                                     If choices.Count = 0 Then Return
+                                     Dim target As Button = choices.FirstOrDefault(Function(b) b.Text.Replace("&", "") = buttons(texts.Count))
+                                     Dim text As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                     If box.InvokeRequired Then problems.Add("shown off the window's thread: " & text)
+                                     If target Is Nothing Then problems.Add("no " & buttons(texts.Count) & " button: " & text)
+                                     texts.Add(text)
+                                     answered.Add(box)
+                                     box.Invoke(New Action(AddressOf If(target, choices(0)).PerformClick))
+                                 End Sub
+        clicker.Start()
         Dim until As DateTime = DateTime.Now.AddSeconds(15)
-        Dim box As Form = Nothing
-        Dim target As Button = Nothing
-        Do While target Is Nothing
-            If DateTime.Now > until Then Assert.Fail("No message box with " & button & " appeared.")
-            Pump(50)
-            box = MessageBoxes().FirstOrDefault()
-            If box IsNot Nothing Then target = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = button)
-        Loop
-        Dim text As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-        box.Invoke(New Action(AddressOf target.PerformClick))
-        Do While MessageBoxes().Contains(box)
+        Do While texts.Count < buttons.Length OrElse MessageBoxes().Intersect(answered).Any()
+            If DateTime.Now > until Then Exit Do
             Pump(50)
         Loop
-        Return text
+        clicker.Stop()
+        Assert.That(problems, [Is].Empty)
+        Return texts.ToArray()
     End Function
 End Class
