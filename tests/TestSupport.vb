@@ -138,6 +138,7 @@ Public MustInherit Class ProgramTest
             Pump(50)
         Loop
         clicker.Stop()
+        Assert.That(texts.Count, [Is].EqualTo(buttons.Length), "message boxes answered before the time ran out")
         Assert.That(problems, [Is].Empty)
         Return texts.ToArray()
     End Function
