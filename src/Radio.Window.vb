@@ -35,7 +35,7 @@ Partial Public Class Radio
 #End Region
 
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub Radio_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         Dim ratio As Double ' variable scalling multiplicator          
         ' Scales by the change since the last resize: width 800 to 1000 gives 1.25, so a 400-wide
         ' panel becomes 500. PrevFormWidth must be nonzero before the first resize.

@@ -13,9 +13,8 @@ Partial Public Class Radio
     ''' </summary>
     Public Declare Function SetProcessWorkingSetSize Lib "Kernel32.dll" (ByVal process As IntPtr, ByVal minimumWorkingSetSize As Int32, ByVal maximumWorkingSetSize As Int32) As Int32
     Const Panel2Height As Integer = 542
-    Const FormHgtMinusRedPanelHgt As Integer = 144
     ''' <summary>
-    ''' Starts at 778 and, unlike the two constants above, can be reassigned at run time.
+    ''' Starts at 778 and, unlike the constant above, can be reassigned at run time.
     ''' </summary>
     Dim PrevFormWidth As Integer = 778
 
