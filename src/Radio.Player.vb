@@ -440,11 +440,11 @@ Partial Public Class Radio
             Dim request As HttpWebRequest = WebRequest.Create("http://player-updates.example/radiover.txt")
             Dim response As HttpWebResponse = request.GetResponse
             Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
-            Dim Onto As String = reader.ReadToEnd()
+            Dim newestversion As String = reader.ReadToEnd()
             response.Close()
-            Dim T As String = Application.ProductVersion
+            Dim currentversion As String = Application.ProductVersion
             Invoke(Sub()
-                       If Onto.Trim() = T Then
+                       If newestversion.Trim() = currentversion Then
                            Label1.Text = "No updates."
                            MessageBox.Show("You have the latest version.")
                            Label1.Visible = False
@@ -477,12 +477,12 @@ Partial Public Class Radio
             Dim request As HttpWebRequest = WebRequest.Create("http://player-updates.example/radiover.txt")
             Dim response As HttpWebResponse = request.GetResponse
             Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
-            Dim Onto As String = reader.ReadToEnd()
+            Dim newestversion As String = reader.ReadToEnd()
             response.Close()
-            Dim T As String = Application.ProductVersion
+            Dim currentversion As String = Application.ProductVersion
             ' At launch the check stays silent when the version matches and prompts only when it
             ' does not. The menu-driven AutoUpdate reports both outcomes.
-            If Onto.Trim() = T Then
+            If newestversion.Trim() = currentversion Then
             Else
                 ' BeginInvoke, as Mono's Invoke runs the call on this thread while Radio is still loading.
                 EndInvoke(BeginInvoke(Sub()
