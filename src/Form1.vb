@@ -7,8 +7,6 @@
 ''' </summary>
 Public Class Form1
 
-    Dim settings As New My.MySettings
-
     ''' <summary>
     ''' Copies every box's Checked state into its matching cbN setting, one to one by number, each
     ''' time the window closes.
