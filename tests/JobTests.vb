@@ -1,7 +1,7 @@
 Imports System.Net
 Imports Radio_App.My
 
-''' <summary>One test for each job in the program's list, through its own windows, menus and buttons.</summary>
+''' <summary>One test for each thing the program does, through its own windows, menus and buttons.</summary>
 Public Class JobTests
     Inherits ProgramTest
 

@@ -1,6 +1,6 @@
 Imports Radio_App.My
 
-''' <summary>The rules that the jobs rest on: their ranges, fallbacks, locks and outcomes.</summary>
+''' <summary>The rules that the program's work rests on: ranges, fallbacks, locks and outcomes.</summary>
 Public Class RuleTests
     Inherits ProgramTest
 
